@@ -58,8 +58,7 @@ Partial Friend Class Form1
 	End Sub
 	''' <summary>
 	''' Fills the form from loaded values and replaces zero or out-of-range entries with defaults.
-	''' Defaults are written back through ByRef, but callers pass parenthesized copies, so only
-	''' array contents are changed for them.
+	''' Defaults are written back through ByRef.
 	''' </summary>
 	Sub hyouji_moji(ByRef Comment As String, ByRef L1 As Short, ByRef L2 As Short, ByRef N0 As Short, ByRef FREH As Double, ByRef FY1 As Double, ByRef FY0 As Double, ByRef Xmax As Double, ByRef FX0 As Double, ByRef iDV As Short, ByRef iN1 As Short, ByRef iN2 As Short, ByRef iN3 As Short, ByRef EH(,) As Double, ByRef MH(,) As Double, ByRef DH() As Double)
 		
@@ -234,11 +233,9 @@ Partial Friend Class Form1
         ' File number 1 stays open through both calls below and is closed only afterwards.
         FileOpen(1, Path, OpenMode.Input)
 
-        ' Parenthesized arguments pass copies, so values set inside these calls never reach the
-        ' locals. The arrays still share their elements, because only the reference is copied.
-        get_data((Comment), (N0), (L2), (iDV), (L1), (iN1), (iN2), (iN3), (FREH), (FY1), (FY0), (FX0), (Xmax), (EH), (MH), (DH))
+        get_data(Comment, L1, L2, N0, iDV, iN1, iN2, iN3, FREH, FY1, FY0, Xmax, FX0, EH, MH, DH)
 
-        hyouji_moji((Comment), (N0), (L2), (iDV), (FREH), (FY1), (FY0), (Xmax), (FX0), (L1), (iN1), (iN2), (iN3), (EH), (MH), (DH))
+        hyouji_moji(Comment, L1, L2, N0, FREH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, EH, MH, DH)
         FileClose(1)
         pat2 = System.IO.Path.GetFileName(Path)
         ' Drops the four-character extension, e.g. "REF-1.MRF" shows as "REF-1".
@@ -330,9 +327,9 @@ Partial Friend Class Form1
         ReDim DH(40)
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-2.MRF"
         FileOpen(1, Path, OpenMode.Input)
-        get_data((Comment), (N0), (L2), (iDV), (L1), (iN1), (iN2), (iN3), (FREH), (FY1), (FY0), (FX0), (Xmax), (EH), (MH), (DH))
+        get_data(Comment, L1, L2, N0, iDV, iN1, iN2, iN3, FREH, FY1, FY0, Xmax, FX0, EH, MH, DH)
 
-        hyouji_moji((Comment), (N0), (L2), (iDV), (FREH), (FY1), (FY0), (Xmax), (FX0), (L1), (iN1), (iN2), (iN3), (EH), (MH), (DH))
+        hyouji_moji(Comment, L1, L2, N0, FREH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, EH, MH, DH)
 
         FileClose(1)
         pat2 = System.IO.Path.GetFileName(Path)
@@ -402,8 +399,8 @@ Partial Friend Class Form1
         ReDim DH(40)
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-3.MRF"
         FileOpen(1, Path, OpenMode.Input)
-        get_data((Comment), (N0), (L2), (iDV), (L1), (iN1), (iN2), (iN3), (FREH), (FY1), (FY0), (FX0), (Xmax), (EH), (MH), (DH))
-        hyouji_moji((Comment), (N0), (L2), (iDV), (FREH), (FY1), (FY0), (Xmax), (FX0), (L1), (iN1), (iN2), (iN3), (EH), (MH), (DH))
+        get_data(Comment, L1, L2, N0, iDV, iN1, iN2, iN3, FREH, FY1, FY0, Xmax, FX0, EH, MH, DH)
+        hyouji_moji(Comment, L1, L2, N0, FREH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, EH, MH, DH)
 
         FileClose(1)
         pat2 = System.IO.Path.GetFileName(Path)
