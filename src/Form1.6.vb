@@ -299,9 +299,9 @@ Partial Friend Class Form1
 
         Else
 
-            ' Assigning Text30 raises Text30_TextChanged, which writes Text30 / 1000 back into
-            ' Text10 when positive. Zero stays zero and shows " 0" here.
-            Text30.Text = Str(Math.Abs(retyoko))
+            ' Shown in mm, as Command25 shows it; assigning Text30 raises Text30_TextChanged, which
+            ' writes Text30 / 1000 back into Text10 when positive. Zero stays zero and shows " 0".
+            Text30.Text = Str(Math.Abs(retyoko) * 1000)
 
         End If
 

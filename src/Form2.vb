@@ -125,6 +125,18 @@ Partial Friend Class Form2
 	End Sub
 
 	''' <summary>
+	''' Reflection coefficient at depth X (0 to D); at an interface, the value just right of it.
+	''' </summary>
+	Friend Sub hansha(ByVal X As Double, ByRef RX As Double, ByRef RY As Double)
+		Dim j As Short
+		j = 2
+		Do While j < NT And RR(j) < X
+			j = j + 1
+		Loop
+		Call hansha_in(j, X, RX, RY)
+	End Sub
+
+	''' <summary>
 	''' Draws |Γ| at NS + 1 evenly spaced depths from 0 to D, FY0 at the bottom and FY1 at the top;
 	''' L2 > 0 draws points, otherwise lines.
 	''' </summary>
@@ -132,16 +144,12 @@ Partial Friend Class Form2
 		Dim bmp As New System.Drawing.Bitmap(Picture1.ClientSize.Width, Picture1.ClientSize.Height)
 		Dim g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(bmp)
 		Dim pts(NS) As System.Drawing.PointF
-		Dim s, j As Short
+		Dim s As Short
 		Dim X, RX, RY As Double
 		g.Clear(System.Drawing.Color.White)
 		For s = 0 To NS
 			X = D * s / NS
-			j = 2
-			Do While j < NT And RR(j) < X
-				j = j + 1
-			Loop
-			Call hansha_in(j, X, RX, RY)
+			Call hansha(X, RX, RY)
 			pts(s) = New System.Drawing.PointF((bmp.Width - 1) * s / NS, (bmp.Height - 1) * (FY1 - System.Math.Sqrt(RX ^ 2 + RY ^ 2)) / (FY1 - FY0))
 		Next
 		If L2 > 0 Then
