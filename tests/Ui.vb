@@ -19,6 +19,7 @@ Friend Module Ui
 
     Friend ReadOnly Property Education As String
         Get
+            Start()
             Return IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "Education")
         End Get
     End Property
@@ -39,8 +40,9 @@ Friend Module Ui
     Private Sub Start()
         SyncLock Dialogs
             If main Is Nothing Then
-                IO.Directory.CreateDirectory(Education)
-                IO.File.Copy(IO.Path.Combine(Bin, "..", "..", "..", "..", "src", "Education", "REF-0.MRF"), IO.Path.Combine(Education, "REF-0.MRF"))
+                Dim folder = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "Education")
+                IO.Directory.CreateDirectory(folder)
+                IO.File.Copy(IO.Path.Combine(Bin, "..", "..", "..", "..", "src", "Education", "REF-0.MRF"), IO.Path.Combine(folder, "REF-0.MRF"))
                 Dim t As New Thread(AddressOf RunProgram)
                 t.IsBackground = True
                 t.SetApartmentState(ApartmentState.STA)
