@@ -1,21 +1,18 @@
 ' Stand-in for Microsoft.VisualBasic.Compatibility (the VB6 compatibility library), which is not
 ' to be had here: only the members that MRef calls. TextBoxArray gathers Form1's indexed text boxes
 ' and raises one MouseDown for all of them; the Support functions convert twips and pixels.
-Option Strict On
-Imports System.ComponentModel
-Imports System.Drawing
 
 Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
 
     Public Class TextBoxArray
-        Inherits Component
-        Implements ISupportInitialize
+        Inherits System.ComponentModel.Component
+        Implements System.ComponentModel.ISupportInitialize
 
         Private ReadOnly boxes As New Dictionary(Of Short, TextBox)
 
         Public Event MouseDown As MouseEventHandler
 
-        Public Sub New(ByVal container As IContainer)
+        Public Sub New(ByVal container As System.ComponentModel.IContainer)
             container.Add(Me)
         End Sub
 
@@ -34,10 +31,10 @@ Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
             RaiseEvent MouseDown(sender, e)
         End Sub
 
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
 
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
     End Class
 

@@ -1,5 +1,3 @@
-Imports System.Numerics
-
 Public Class Form2Tests
     Private Const Quarter As Double = 3.7474   ' λ/4 in ε = 4 at 10 GHz, mm
 

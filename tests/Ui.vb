@@ -1,18 +1,17 @@
-Imports System.Threading
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Starts MRef once, the way the program starts (My.Application with Form1 as main form), on a
 ''' thread of its own, and runs the tests' steps on that thread. test.sh points HOME at a new
-''' temporary folder; the shipped REF-0.MRF is copied into its Education folder, never over a file. Modal dialogs (the opening Form4, Form3, message boxes, file
-''' dialogs) are closed as soon as they show, and their names and texts are kept in Dialogs.
+''' temporary folder; the shipped REF-0.MRF is copied into its Education folder, never over a
+''' file. Modal dialogs (the opening Form4, Form3, message boxes, file dialogs) are closed as soon
+''' as they show, and their names and texts are kept in Dialogs.
 ''' </summary>
 Friend Module Ui
     Friend ReadOnly Dialogs As New List(Of String)
     ''' <summary>Form1's text boxes by name, as the settings screen first came up.</summary>
     Friend AtStart As Dictionary(Of String, String)
-    Private ReadOnly started As New ManualResetEventSlim()
+    Private ReadOnly started As New Threading.ManualResetEventSlim()
     Private main As Form
 
     Friend ReadOnly Bin As String = IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location)
@@ -43,9 +42,9 @@ Friend Module Ui
                 Dim folder = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "Education")
                 IO.Directory.CreateDirectory(folder)
                 IO.File.Copy(IO.Path.Combine(Bin, "..", "..", "..", "..", "src", "Education", "REF-0.MRF"), IO.Path.Combine(folder, "REF-0.MRF"))
-                Dim t As New Thread(AddressOf RunProgram)
+                Dim t As New Threading.Thread(AddressOf RunProgram)
                 t.IsBackground = True
-                t.SetApartmentState(ApartmentState.STA)
+                t.SetApartmentState(Threading.ApartmentState.STA)
                 t.Start()
                 If Not started.Wait(60000) Then Throw New TimeoutException("Form1 did not come up")
             End If
