@@ -1,7 +1,8 @@
 Public Class Form1Tests
     <Fact>
     Public Sub SaveThenLoad_BringsBackTheSetting()
-        For n = 1 To 9
+        For i = 1 To 9
+            Dim n = i
             Dim shown = Ui.Run(Function(f)
                                    Setting.Layers(f, {1, 2.5, 1}, {0, 1.5, 0})
                                    f.Text1.Text = "Test" & n
