@@ -117,9 +117,12 @@ Partial Friend Class Form2
 	''' Reflection coefficient at depth X inside layer j: Γ(X) = Γ(RR(j)⁻)·exp(-2jk(RR(j) - X)).
 	''' </summary>
 	Private Sub hansha_in(ByVal j As Short, ByVal X As Double, ByRef RX As Double, ByRef RY As Double)
-		Dim EX, EY As Double
-		EX = FNEXPX(2 * KY(j) * (RR(j) - X), -2 * KX(j) * (RR(j) - X))
-		EY = FNEXPY(2 * KY(j) * (RR(j) - X), -2 * KX(j) * (RR(j) - X))
+		Dim EA, EB, EX, EY As Double
+		'-2jk(RR(j) - X) = EA + jEB
+		EA = 2 * KY(j) * (RR(j) - X)
+		EB = -2 * KX(j) * (RR(j) - X)
+		EX = FNEXPX(EA, EB)
+		EY = FNEXPY(EA, EB)
 		RX = FNX(GX(j), GY(j), EX, EY)
 		RY = FNY(GX(j), GY(j), EX, EY)
 	End Sub

@@ -25,14 +25,9 @@ Friend Module Setting
         Next
     End Sub
 
-    ''' <summary>Presses a control's button or menu item by its name on Form1.</summary>
+    ''' <summary>Presses a button of Form1 by its name.</summary>
     Friend Sub Press(ByVal f As Global.MRef.Form1, ByVal name As String)
-        Dim c = CallByName(f, name, CallType.Get)
-        If TypeOf c Is Button Then
-            CType(c, Button).PerformClick()
-        Else
-            CType(c, ToolStripMenuItem).PerformClick()
-        End If
+        CType(CallByName(f, name, CallType.Get), Button).PerformClick()
     End Sub
 
     ''' <summary>Raises a protected On... event method, as a click or a mouse press does.</summary>
