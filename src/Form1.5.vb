@@ -247,67 +247,112 @@ Partial Friend Class Form1
     End Sub
     Private Sub Command11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command11.Click
         Dim Path, pat2 As String
+        On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-1.MRF"
-        ' There is no error trap here, so a failure to create the file raises out of the handler.
         put_data((Path))
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
+        Exit Sub
+write_error:
+        ' Frees file number 1 and reports the failure; the file name is not shown.
+        FileClose(1)
+        MsgBox("エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description, , "エラー")
     End Sub
     Private Sub Command12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command12.Click
         Dim Path, pat2 As String
+        On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-2.MRF"
         put_data((Path))
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
+        Exit Sub
+write_error:
+        FileClose(1)
+        MsgBox("エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description, , "エラー")
     End Sub
     Private Sub Command13_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command13.Click
         Dim Path, pat2 As String
+        On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-3.MRF"
         put_data((Path))
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
+        Exit Sub
+write_error:
+        FileClose(1)
+        MsgBox("エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description, , "エラー")
     End Sub
     Private Sub Command14_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command14.Click
         Dim Path, pat2 As String
+        On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-4.MRF"
         put_data((Path))
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
+        Exit Sub
+write_error:
+        FileClose(1)
+        MsgBox("エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description, , "エラー")
     End Sub
     Private Sub Command15_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command15.Click
         Dim Path, pat2 As String
+        On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-5.MRF"
         put_data((Path))
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
+        Exit Sub
+write_error:
+        FileClose(1)
+        MsgBox("エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description, , "エラー")
     End Sub
     Private Sub Command16_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command16.Click
         Dim Path, pat2 As String
+        On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-6.MRF"
         put_data((Path))
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
+        Exit Sub
+write_error:
+        FileClose(1)
+        MsgBox("エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description, , "エラー")
     End Sub
     Private Sub Command17_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command17.Click
         Dim Path, pat2 As String
+        On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-7.MRF"
         put_data((Path))
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
+        Exit Sub
+write_error:
+        FileClose(1)
+        MsgBox("エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description, , "エラー")
     End Sub
     Private Sub Command18_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command18.Click
         Dim Path, pat2 As String
+        On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-8.MRF"
         put_data((Path))
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
+        Exit Sub
+write_error:
+        FileClose(1)
+        MsgBox("エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description, , "エラー")
     End Sub
     Private Sub Command19_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command19.Click
         Dim Path, pat2 As String
+        On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-9.MRF"
         put_data((Path))
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
+        Exit Sub
+write_error:
+        FileClose(1)
+        MsgBox("エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description, , "エラー")
     End Sub
     Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
         On Error Resume Next
@@ -415,6 +460,7 @@ Partial Friend Class Form1
         '設定終わり
         Dim Path As String
         Dim N0 As Short
+        On Error GoTo write_error
         ' Stays True whenever validation exits early; it is cleared only after the preset is
         ' saved.
         endflag = True
@@ -436,11 +482,14 @@ Partial Friend Class Form1
         If Val(Text4.Text) = 2 And Val(Text18.Text) > 1 Then
             Text18.Text = "1"
         End If
-        ' N0 must be 1 to 40, otherwise the layer index below falls outside the text box arrays.
+        ' N0 must be 1 to 40, the layers that the text box arrays hold.
         N0 = Val(Text4.Text)
+        If N0 < 1 Or N0 > 40 Then
+            MsgBox("層数は1～40でなければいけません")
+            Exit Sub
+        End If
         ' Air means 1 in Text41 and Text43 and 0 in Text42 and Text44. CInt rounds before
-        ' comparing, so "1.2" passes as 1. Non-numeric text raises, because this handler has no
-        ' error trap.
+        ' comparing, so "1.2" passes as 1. Non-numeric text raises, and the error is reported.
         If CInt(Text41(0).Text) <> 1 Or CInt(Text42(0).Text) <> 0 Or CInt(Text43(0).Text) <> 1 Or CInt(Text44(0).Text) <> 0 Then
             MsgBox("第１層は空気でなければいけません")
             Exit Sub
@@ -455,5 +504,10 @@ Partial Friend Class Form1
         endflag = False
         Me.Hide()
         Form2.Visible = True
+        Exit Sub
+write_error:
+        ' Frees file number 1 and reports the failure, such as non-numeric text in a layer.
+        FileClose(1)
+        MsgBox("エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description, , "エラー")
     End Sub
 End Class

@@ -8,8 +8,8 @@ Partial Friend Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command4.Click
-        ' With Resume Next, a missing file or bad data skips the failing step and the form keeps
-        ' whatever values were already shown. The check below runs right after Err.Clear.
+        ' With Resume Next, a missing file or bad data skips the failing step, and the check at
+        ' the end reports the error.
         On Error Resume Next
         Err.Clear()
 
@@ -24,10 +24,6 @@ Partial Friend Class Form1
         Dim midas As Double
         Dim errmess As String
 
-        If Err.Number <> 0 Then
-            errmess = "エラー番号 " + Str(Err.Number) + Err.Source + " でエラーが発生しました。 " & vbCr & Err.Description
-            MsgBox(errmess, , "エラー")
-        End If
         tit = ""
         ' Fresh arrays with indexes 0 to 40, e.g. her5 is 41 rows by 2 columns, so values from an
         ' earlier load cannot leak into this one.
@@ -45,6 +41,10 @@ Partial Friend Class Form1
         fn1 = System.IO.Path.GetFileName(fnam)
         ' Strips the four-character ".MRF" extension: "REF-4.MRF" shows as "REF-4".
         Label100.Text = VB.Left(fn1, Len(fn1) - 4)
+        If Err.Number <> 0 Then
+            errmess = "エラー番号 " + Str(Err.Number) + Err.Source + " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(errmess, , "エラー")
+        End If
     End Sub
     Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command5.Click
         On Error Resume Next
@@ -61,10 +61,6 @@ Partial Friend Class Form1
         Dim midas As Double
         Dim errmess As String
 
-        If Err.Number <> 0 Then
-            errmess = "エラー番号 " + Str(Err.Number) + Err.Source + " でエラーが発生しました。 " & vbCr & Err.Description
-            MsgBox(errmess, , "エラー")
-        End If
         tit = ""
         ReDim her5(40, 1)
         ReDim her7(40, 1)
@@ -77,6 +73,10 @@ Partial Friend Class Form1
         FileClose(1)
         fn1 = System.IO.Path.GetFileName(fnam)
         Label100.Text = VB.Left(fn1, Len(fn1) - 4)
+        If Err.Number <> 0 Then
+            errmess = "エラー番号 " + Str(Err.Number) + Err.Source + " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(errmess, , "エラー")
+        End If
     End Sub
     Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command6.Click
         On Error Resume Next
@@ -93,10 +93,6 @@ Partial Friend Class Form1
         Dim midas As Double
         Dim errmess As String
 
-        If Err.Number <> 0 Then
-            errmess = "エラー番号 " + Str(Err.Number) + Err.Source + " でエラーが発生しました。 " & vbCr & Err.Description
-            MsgBox(errmess, , "エラー")
-        End If
         tit = ""
         ReDim her5(40, 1)
         ReDim her7(40, 1)
@@ -110,6 +106,10 @@ Partial Friend Class Form1
         FileClose(1)
         fn1 = System.IO.Path.GetFileName(fnam)
         Label100.Text = VB.Left(fn1, Len(fn1) - 4)
+        If Err.Number <> 0 Then
+            errmess = "エラー番号 " + Str(Err.Number) + Err.Source + " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(errmess, , "エラー")
+        End If
     End Sub
     Private Sub Command7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command7.Click
         On Error Resume Next
@@ -126,10 +126,6 @@ Partial Friend Class Form1
         Dim midas As Double
         Dim errmess As String
 
-        If Err.Number <> 0 Then
-            errmess = "エラー番号 " + Str(Err.Number) + Err.Source + " でエラーが発生しました。 " & vbCr & Err.Description
-            MsgBox(errmess, , "エラー")
-        End If
         tit = ""
         ReDim her5(40, 1)
         ReDim her7(40, 1)
@@ -143,6 +139,10 @@ Partial Friend Class Form1
         FileClose(1)
         fn1 = System.IO.Path.GetFileName(fnam)
         Label100.Text = VB.Left(fn1, Len(fn1) - 4)
+        If Err.Number <> 0 Then
+            errmess = "エラー番号 " + Str(Err.Number) + Err.Source + " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(errmess, , "エラー")
+        End If
     End Sub
     Private Sub Command8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command8.Click
         On Error Resume Next
@@ -159,10 +159,6 @@ Partial Friend Class Form1
         Dim midas As Double
         Dim errmess As String
 
-        If Err.Number <> 0 Then
-            errmess = "エラー番号 " + Str(Err.Number) + Err.Source + " でエラーが発生しました。 " & vbCr & Err.Description
-            MsgBox(errmess, , "エラー")
-        End If
         tit = ""
         ReDim her5(40, 1)
         ReDim her7(40, 1)
@@ -176,6 +172,10 @@ Partial Friend Class Form1
         FileClose(1)
         fn1 = System.IO.Path.GetFileName(fnam)
         Label100.Text = VB.Left(fn1, Len(fn1) - 4)
+        If Err.Number <> 0 Then
+            errmess = "エラー番号 " + Str(Err.Number) + Err.Source + " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(errmess, , "エラー")
+        End If
     End Sub
     Private Sub Command9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command9.Click
         On Error Resume Next
@@ -192,10 +192,6 @@ Partial Friend Class Form1
         Dim midas As Double
         Dim errmess As String
 
-        If Err.Number <> 0 Then
-            errmess = "エラー番号 " + Str(Err.Number) + Err.Source + " でエラーが発生しました。 " & vbCr & Err.Description
-            MsgBox(errmess, , "エラー")
-        End If
         tit = ""
         ReDim her5(40, 1)
         ReDim her7(40, 1)
@@ -209,6 +205,10 @@ Partial Friend Class Form1
         FileClose(1)
         fn1 = System.IO.Path.GetFileName(fnam)
         Label100.Text = VB.Left(fn1, Len(fn1) - 4)
+        If Err.Number <> 0 Then
+            errmess = "エラー番号 " + Str(Err.Number) + Err.Source + " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(errmess, , "エラー")
+        End If
     End Sub
     Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
@@ -235,10 +235,6 @@ Partial Friend Class Form1
 
         Dim colorx As Integer
         Dim colory As Integer
-        If Err.Number <> 0 Then
-            errmess = "エラー番号 " + Str(Err.Number) + Err.Source + " でエラーが発生しました。 " & vbCr & Err.Description
-            MsgBox(errmess, , "エラー")
-        End If
 
         colorx = &H8000000F
         colory = &H8000000F
@@ -258,6 +254,10 @@ Partial Friend Class Form1
 
         Call hyouji_moji(tit, lofflag, mats, matefflag, maxs, pit, her2, midas, enda, mat, snum, maxp, linuse, her5, her7, her4)
         FileClose(1)
+        If Err.Number <> 0 Then
+            errmess = "エラー番号 " + Str(Err.Number) + Err.Source + " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(errmess, , "エラー")
+        End If
         mainApplicationContext = New ApplicationContext()
         ' This second Form1 is made the main form of a new ApplicationContext, with f_Closed
         ' handling its close.
@@ -373,10 +373,6 @@ Partial Friend Class Form1
 
         Dim kekka As DialogResult
 
-        If Err.Number <> 0 Then
-            errmess = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " + vbCr & Err.Description
-            MsgBox(errmess, , "エラー")
-        End If
 
         tit = ""
         ReDim her5(40, 1)
@@ -402,6 +398,11 @@ Partial Friend Class Form1
         Call get_data(tit, lofflag, mats, matefflag, mat, snum, maxp, linuse, maxs, pit, her2, midas, enda, her5, her7, her4)
         Call hyouji_moji(tit, lofflag, mats, matefflag, maxs, pit, her2, midas, enda, mat, snum, maxp, linuse, her5, her7, her4)
         FileClose(1)
+        If Err.Number <> 0 Then
+            errmess = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " + vbCr & Err.Description
+            MsgBox(errmess, , "エラー")
+            Exit Sub
+        End If
         fn1 = System.IO.Path.GetFileName(fnam)
         Label100.Text = VB.Left(fn1, Len(fn1) - 4)
     End Sub
@@ -430,7 +431,7 @@ Partial Friend Class Form1
 
     Public Sub MRefWrite_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MRefWrite.Click
         ' Any error, including one inside put_data, jumps to write_error2, which closes file
-        ' number 1 and resumes at write_error, so put_data runs again with the same file name.
+        ' number 1 and reports the error.
         On Error GoTo write_error2
         Dim fn1 As String
         Dim kaku As String
@@ -440,6 +441,9 @@ Partial Friend Class Form1
         SaveFileDialog1.Filter = "MRef File(*.MRF)|*.MRF"
         ' No prompt is shown when the chosen file does not yet exist.
         SaveFileDialog1.CreatePrompt = False
+        ' Cleared before showing, as in MRefRead_Click, so that a cancel does not keep the name
+        ' chosen last time.
+        SaveFileDialog1.FileName = ""
         kekka = SaveFileDialog1.ShowDialog()
 
         kaku = SaveFileDialog1.FileName
@@ -457,9 +461,9 @@ write_error:
 
         Exit Sub
 write_error2:
-        ' Frees file number 1 so the retried put_data can open it again.
+        ' Frees file number 1 and reports the failure; the file name is not shown.
         FileClose(1)
-        Resume write_error
+        MsgBox("エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description, , "エラー")
 
     End Sub
 

@@ -14,6 +14,19 @@ Public Class Form1Tests
                                End Function)
             Assert.Equal({"Test" & n, " 3", " 5", " 2.5", " 1.5", "REF-" & n}, shown)
         Next
+        ' A preset that cannot be written, here a folder in its place: a message, and no name.
+        Dim blocked = IO.Path.Combine(Ui.Education, "REF-9.MRF")
+        IO.File.Delete(blocked)
+        IO.Directory.CreateDirectory(blocked)
+        Dim before = Ui.Dialogs.Count
+        Dim label = Ui.Run(Function(f)
+                               f.Label100.Text = "before"
+                               Setting.Press(f, "Command19")
+                               Return f.Label100.Text
+                           End Function)
+        IO.Directory.Delete(blocked)
+        Assert.Equal("before", label)
+        Assert.Equal(": エラー OK", Ui.Dialogs.Skip(before).Single())
     End Sub
 
     <Fact>

@@ -111,7 +111,7 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
-    Public Sub Calculate_CapsTheRepeatAndRefusesANonAirOuterLayer()
+    Public Sub Calculate_CapsTheRepeatAndRefusesWhatItCannotCompute()
         Dim capped = Ui.Run(Function(f)
                                 Setting.Layers(f, {1, 4, 2.25, 1}, {0, Quarter, 4.99654, 0})
                                 f.Text17.Text = " 9"
@@ -121,11 +121,18 @@ Public Class Form2Tests
                             End Function)
         Assert.Equal({" 3", "100", "True"}, capped)
         Dim before = Ui.Dialogs.Count
+        ' A last layer that is not air, 41 layers, and a layer field left empty: each a message.
         Dim refused = Ui.Run(Function(f)
                                  Setting.Layers(f, {1, 4, 4}, {0, Quarter, 0})
-                                 Return Calculate(f).Shown OrElse Not f.Visible
+                                 Dim shown = Calculate(f).Shown
+                                 Setting.Layers(f, {1, 4, 1}, {0, Quarter, 0})
+                                 f.Text4.Text = " 41"
+                                 shown = shown OrElse Calculate(f).Shown
+                                 Setting.Layers(f, {1, 4, 1}, {0, Quarter, 0})
+                                 f.Text41(0).Text = ""
+                                 Return shown OrElse Calculate(f).Shown OrElse Not f.Visible
                              End Function)
         Assert.False(refused)
-        Assert.Equal(before + 1, Ui.Dialogs.Count)
+        Assert.Equal(before + 3, Ui.Dialogs.Count)
     End Sub
 End Class

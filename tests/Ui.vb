@@ -9,6 +9,8 @@
 ''' </summary>
 Friend Module Ui
     Friend ReadOnly Dialogs As New List(Of String)
+    ''' <summary>A file name that the next file dialog is given and accepted with, as a user types it.</summary>
+    Friend Answer As String
     ''' <summary>Form1's text boxes by name, as the settings screen first came up.</summary>
     Friend AtStart As Dictionary(Of String, String)
     Private ReadOnly started As New Threading.ManualResetEventSlim()
@@ -60,7 +62,11 @@ Friend Module Ui
 
     Private Sub CloseDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If f.Visible AndAlso f.Modal Then
+            If f.Visible AndAlso f.Modal AndAlso Answer IsNot Nothing AndAlso f.Controls.OfType(Of ComboBox)().Any() Then
+                f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Answer
+                Answer = Nothing
+                f.AcceptButton.PerformClick()
+            ElseIf f.Visible AndAlso f.Modal Then
                 Dialogs.Add(f.Name & ": " & f.Text & " " & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
                 f.Close()
             ElseIf main Is Nothing AndAlso Dialogs.Count > 0 AndAlso f.Visible AndAlso TypeOf f Is Global.MRef.Form1 Then
