@@ -452,7 +452,6 @@ Partial Friend Class Form1
         If kaku = "" Then
             Exit Sub
         End If
-write_error:
 
         Call put_data(kaku)
         fn1 = System.IO.Path.GetFileName(kaku)
