@@ -13,30 +13,25 @@ Partial Friend Class Form1
         On Error Resume Next
         Err.Clear()
 
-        Dim her1(40), her4(40) As Double
+        Dim DH(40) As Double
         Dim fnam As String
         Dim fn1 As String
-        Dim her5(40, 1), her7(40, 1) As Double
-        Dim rot, enda, maxs, pit, her2, her3 As Double
-        Dim mat, mats, matre, textflag, lofflag, matefflag, materefflag As Short
-        Dim tit As String
-        Dim lnum, snum, maxp, linuse As Short
-        Dim midas As Double
+        Dim EH(40, 1), MH(40, 1) As Double
+        Dim FX0, FREH, FY1, FY0 As Double
+        Dim iDV, L2, L1, N0 As Short
+        Dim Comment As String
+        Dim iN1, iN2, iN3 As Short
+        Dim Xmax As Double
         Dim errmess As String
 
-        tit = ""
-        ' Fresh arrays with indexes 0 to 40, e.g. her5 is 41 rows by 2 columns, so values from an
-        ' earlier load cannot leak into this one.
-        ReDim her5(40, 1)
-        ReDim her7(40, 1)
-        ReDim her4(40)
+        Comment = ""
         fnam = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "Education" & "\" & "REF-4.MRF"
         ' The file stays open on number 1 through both calls below and is closed only after
         ' display.
         FileOpen(1, fnam, OpenMode.Input)
-        Call get_data(tit, lofflag, mats, matefflag, mat, snum, maxp, linuse, maxs, pit, her2, midas, enda, her5, her7, her4)
+        Call get_data(Comment, L1, L2, N0, iDV, iN1, iN2, iN3, FREH, FY1, FY0, Xmax, FX0, EH, MH, DH)
 
-        Call hyouji_moji(tit, lofflag, mats, matefflag, maxs, pit, her2, midas, enda, mat, snum, maxp, linuse, her5, her7, her4)
+        Call hyouji_moji(Comment, L1, L2, N0, FREH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, EH, MH, DH)
         FileClose(1)
         fn1 = System.IO.Path.GetFileName(fnam)
         ' Strips the four-character ".MRF" extension: "REF-4.MRF" shows as "REF-4".
@@ -50,26 +45,22 @@ Partial Friend Class Form1
         On Error Resume Next
         Err.Clear()
 
-        Dim her1(40), her4(40) As Double
+        Dim DH(40) As Double
         Dim fnam As String
         Dim fn1 As String
-        Dim her5(40, 1), her7(40, 1) As Double
-        Dim rot, enda, maxs, pit, her2, her3 As Double
-        Dim mat, mats, matre, textflag, lofflag, matefflag, materefflag As Short
-        Dim tit As String
-        Dim lnum, snum, maxp, linuse As Short
-        Dim midas As Double
+        Dim EH(40, 1), MH(40, 1) As Double
+        Dim FX0, FREH, FY1, FY0 As Double
+        Dim iDV, L2, L1, N0 As Short
+        Dim Comment As String
+        Dim iN1, iN2, iN3 As Short
+        Dim Xmax As Double
         Dim errmess As String
 
-        tit = ""
-        ReDim her5(40, 1)
-        ReDim her7(40, 1)
-
-        ReDim her4(40)
+        Comment = ""
         fnam = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "Education" & "\" & "REF-5.MRF"
         FileOpen(1, fnam, OpenMode.Input)
-        Call get_data(tit, lofflag, mats, matefflag, mat, snum, maxp, linuse, maxs, pit, her2, midas, enda, her5, her7, her4)
-        Call hyouji_moji(tit, lofflag, mats, matefflag, maxs, pit, her2, midas, enda, mat, snum, maxp, linuse, her5, her7, her4)
+        Call get_data(Comment, L1, L2, N0, iDV, iN1, iN2, iN3, FREH, FY1, FY0, Xmax, FX0, EH, MH, DH)
+        Call hyouji_moji(Comment, L1, L2, N0, FREH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, EH, MH, DH)
         FileClose(1)
         fn1 = System.IO.Path.GetFileName(fnam)
         Label100.Text = VB.Left(fn1, Len(fn1) - 4)
@@ -82,27 +73,23 @@ Partial Friend Class Form1
         On Error Resume Next
         Err.Clear()
 
-        Dim her1(40), her4(40) As Double
+        Dim DH(40) As Double
         Dim fnam As String
         Dim fn1 As String
-        Dim her5(40, 1), her7(40, 1) As Double
-        Dim rot, enda, maxs, pit, her2, her3 As Double
-        Dim mat, mats, matre, textflag, lofflag, matefflag, materefflag As Short
-        Dim tit As String
-        Dim lnum, snum, maxp, linuse As Short
-        Dim midas As Double
+        Dim EH(40, 1), MH(40, 1) As Double
+        Dim FX0, FREH, FY1, FY0 As Double
+        Dim iDV, L2, L1, N0 As Short
+        Dim Comment As String
+        Dim iN1, iN2, iN3 As Short
+        Dim Xmax As Double
         Dim errmess As String
 
-        tit = ""
-        ReDim her5(40, 1)
-        ReDim her7(40, 1)
-
-        ReDim her4(40)
+        Comment = ""
         fnam = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "Education" & "\" & "REF-6.MRF"
         FileOpen(1, fnam, OpenMode.Input)
-        Call get_data(tit, lofflag, mats, matefflag, mat, snum, maxp, linuse, maxs, pit, her2, midas, enda, her5, her7, her4)
+        Call get_data(Comment, L1, L2, N0, iDV, iN1, iN2, iN3, FREH, FY1, FY0, Xmax, FX0, EH, MH, DH)
 
-        Call hyouji_moji(tit, lofflag, mats, matefflag, maxs, pit, her2, midas, enda, mat, snum, maxp, linuse, her5, her7, her4)
+        Call hyouji_moji(Comment, L1, L2, N0, FREH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, EH, MH, DH)
         FileClose(1)
         fn1 = System.IO.Path.GetFileName(fnam)
         Label100.Text = VB.Left(fn1, Len(fn1) - 4)
@@ -115,27 +102,23 @@ Partial Friend Class Form1
         On Error Resume Next
         Err.Clear()
 
-        Dim her1(40), her4(40) As Double
+        Dim DH(40) As Double
         Dim fnam As String
         Dim fn1 As String
-        Dim her5(40, 1), her7(40, 1) As Double
-        Dim rot, enda, maxs, pit, her2, her3 As Double
-        Dim mat, mats, matre, textflag, lofflag, matefflag, materefflag As Short
-        Dim tit As String
-        Dim lnum, snum, maxp, linuse As Short
-        Dim midas As Double
+        Dim EH(40, 1), MH(40, 1) As Double
+        Dim FX0, FREH, FY1, FY0 As Double
+        Dim iDV, L2, L1, N0 As Short
+        Dim Comment As String
+        Dim iN1, iN2, iN3 As Short
+        Dim Xmax As Double
         Dim errmess As String
 
-        tit = ""
-        ReDim her5(40, 1)
-        ReDim her7(40, 1)
-
-        ReDim her4(40)
+        Comment = ""
         fnam = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "Education" & "\" & "REF-7.MRF"
         FileOpen(1, fnam, OpenMode.Input)
-        Call get_data(tit, lofflag, mats, matefflag, mat, snum, maxp, linuse, maxs, pit, her2, midas, enda, her5, her7, her4)
+        Call get_data(Comment, L1, L2, N0, iDV, iN1, iN2, iN3, FREH, FY1, FY0, Xmax, FX0, EH, MH, DH)
 
-        Call hyouji_moji(tit, lofflag, mats, matefflag, maxs, pit, her2, midas, enda, mat, snum, maxp, linuse, her5, her7, her4)
+        Call hyouji_moji(Comment, L1, L2, N0, FREH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, EH, MH, DH)
         FileClose(1)
         fn1 = System.IO.Path.GetFileName(fnam)
         Label100.Text = VB.Left(fn1, Len(fn1) - 4)
@@ -148,27 +131,23 @@ Partial Friend Class Form1
         On Error Resume Next
         Err.Clear()
 
-        Dim her1(40), her4(40) As Double
+        Dim DH(40) As Double
         Dim fnam As String
         Dim fn1 As String
-        Dim her5(40, 1), her7(40, 1) As Double
-        Dim rot, enda, maxs, pit, her2, her3 As Double
-        Dim mat, mats, matre, textflag, lofflag, matefflag, materefflag As Short
-        Dim tit As String
-        Dim lnum, snum, maxp, linuse As Short
-        Dim midas As Double
+        Dim EH(40, 1), MH(40, 1) As Double
+        Dim FX0, FREH, FY1, FY0 As Double
+        Dim iDV, L2, L1, N0 As Short
+        Dim Comment As String
+        Dim iN1, iN2, iN3 As Short
+        Dim Xmax As Double
         Dim errmess As String
 
-        tit = ""
-        ReDim her5(40, 1)
-        ReDim her7(40, 1)
-
-        ReDim her4(40)
+        Comment = ""
         fnam = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "Education" & "\" & "REF-8.MRF"
         FileOpen(1, fnam, OpenMode.Input)
-        Call get_data(tit, lofflag, mats, matefflag, mat, snum, maxp, linuse, maxs, pit, her2, midas, enda, her5, her7, her4)
+        Call get_data(Comment, L1, L2, N0, iDV, iN1, iN2, iN3, FREH, FY1, FY0, Xmax, FX0, EH, MH, DH)
 
-        Call hyouji_moji(tit, lofflag, mats, matefflag, maxs, pit, her2, midas, enda, mat, snum, maxp, linuse, her5, her7, her4)
+        Call hyouji_moji(Comment, L1, L2, N0, FREH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, EH, MH, DH)
         FileClose(1)
         fn1 = System.IO.Path.GetFileName(fnam)
         Label100.Text = VB.Left(fn1, Len(fn1) - 4)
@@ -181,27 +160,23 @@ Partial Friend Class Form1
         On Error Resume Next
         Err.Clear()
 
-        Dim her1(40), her4(40) As Double
+        Dim DH(40) As Double
         Dim fnam As String
         Dim fn1 As String
-        Dim her5(40, 1), her7(40, 1) As Double
-        Dim rot, enda, maxs, pit, her2, her3 As Double
-        Dim mat, mats, matre, textflag, lofflag, matefflag, materefflag As Short
-        Dim tit As String
-        Dim lnum, snum, maxp, linuse As Short
-        Dim midas As Double
+        Dim EH(40, 1), MH(40, 1) As Double
+        Dim FX0, FREH, FY1, FY0 As Double
+        Dim iDV, L2, L1, N0 As Short
+        Dim Comment As String
+        Dim iN1, iN2, iN3 As Short
+        Dim Xmax As Double
         Dim errmess As String
 
-        tit = ""
-        ReDim her5(40, 1)
-        ReDim her7(40, 1)
-
-        ReDim her4(40)
+        Comment = ""
         fnam = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "Education" & "\" & "REF-9.MRF"
         FileOpen(1, fnam, OpenMode.Input)
-        Call get_data(tit, lofflag, mats, matefflag, mat, snum, maxp, linuse, maxs, pit, her2, midas, enda, her5, her7, her4)
+        Call get_data(Comment, L1, L2, N0, iDV, iN1, iN2, iN3, FREH, FY1, FY0, Xmax, FX0, EH, MH, DH)
 
-        Call hyouji_moji(tit, lofflag, mats, matefflag, maxs, pit, her2, midas, enda, mat, snum, maxp, linuse, her5, her7, her4)
+        Call hyouji_moji(Comment, L1, L2, N0, FREH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, EH, MH, DH)
         FileClose(1)
         fn1 = System.IO.Path.GetFileName(fnam)
         Label100.Text = VB.Left(fn1, Len(fn1) - 4)
@@ -222,15 +197,15 @@ Partial Friend Class Form1
         On Error Resume Next
         Err.Clear()
 
-        Dim her1(40), her4(40) As Double
+        Dim DH(40) As Double
         Dim fnam As String
-        Dim her5(40, 1), her7(40, 1) As Double
-        Dim rot, enda, maxs, pit, her2, her3 As Double
-        Dim mat, mats, matre, textflag, lofflag, matefflag, materefflag As Short
-        Dim tit As String
-        Dim lnum, snum As Short
-        Dim maxp, linuse As Short
-        Dim midas As Double
+        Dim EH(40, 1), MH(40, 1) As Double
+        Dim FX0, FREH, FY1, FY0 As Double
+        Dim iDV, L2, L1, N0 As Short
+        Dim Comment As String
+        Dim iN1 As Short
+        Dim iN2, iN3 As Short
+        Dim Xmax As Double
         Dim errmess As String
 
         Dim colorx As Integer
@@ -242,17 +217,13 @@ Partial Friend Class Form1
         ' Both arguments get the same value.
         Call color_change(colorx, colory)
 
-        tit = ""
-        ReDim her5(40, 1)
-        ReDim her7(40, 1)
-
-        ReDim her4(40)
+        Comment = ""
         ' Startup always loads REF-0.MRF from the Education folder under Documents.
         fnam = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "Education" & "\" & "REF-0.MRF"
         FileOpen(1, fnam, OpenMode.Input)
-        Call get_data(tit, lofflag, mats, matefflag, mat, snum, maxp, linuse, maxs, pit, her2, midas, enda, her5, her7, her4)
+        Call get_data(Comment, L1, L2, N0, iDV, iN1, iN2, iN3, FREH, FY1, FY0, Xmax, FX0, EH, MH, DH)
 
-        Call hyouji_moji(tit, lofflag, mats, matefflag, maxs, pit, her2, midas, enda, mat, snum, maxp, linuse, her5, her7, her4)
+        Call hyouji_moji(Comment, L1, L2, N0, FREH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, EH, MH, DH)
         FileClose(1)
         If Err.Number <> 0 Then
             errmess = "エラー番号 " + Str(Err.Number) + Err.Source + " でエラーが発生しました。 " & vbCr & Err.Description
@@ -360,13 +331,13 @@ Partial Friend Class Form1
         On Error Resume Next
         Err.Clear()
 
-        Dim her1(40), her4(40) As Double
-        Dim her5(40, 1), her7(40, 1) As Double
-        Dim rot, enda, maxs, pit, her2, her3 As Double
-        Dim mat, mats, matre, textflag, lofflag, matefflag, materefflag As Short
-        Dim tit As String
-        Dim lnum, snum, maxp, linuse As Short
-        Dim midas As Double
+        Dim DH(40) As Double
+        Dim EH(40, 1), MH(40, 1) As Double
+        Dim FX0, FREH, FY1, FY0 As Double
+        Dim iDV, L2, L1, N0 As Short
+        Dim Comment As String
+        Dim iN1, iN2, iN3 As Short
+        Dim Xmax As Double
         Dim errmess As String
         Dim fnam As String
         Dim fn1 As String
@@ -374,10 +345,7 @@ Partial Friend Class Form1
         Dim kekka As DialogResult
 
 
-        tit = ""
-        ReDim her5(40, 1)
-        ReDim her7(40, 1)
-        ReDim her4(40)
+        Comment = ""
 
         OpenFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "Education"
         ' Cleared before showing, so an empty name after the dialog always means the user
@@ -395,8 +363,8 @@ Partial Friend Class Form1
         End If
         FileOpen(1, fnam, OpenMode.Input)
 
-        Call get_data(tit, lofflag, mats, matefflag, mat, snum, maxp, linuse, maxs, pit, her2, midas, enda, her5, her7, her4)
-        Call hyouji_moji(tit, lofflag, mats, matefflag, maxs, pit, her2, midas, enda, mat, snum, maxp, linuse, her5, her7, her4)
+        Call get_data(Comment, L1, L2, N0, iDV, iN1, iN2, iN3, FREH, FY1, FY0, Xmax, FX0, EH, MH, DH)
+        Call hyouji_moji(Comment, L1, L2, N0, FREH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, EH, MH, DH)
         FileClose(1)
         If Err.Number <> 0 Then
             errmess = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " + vbCr & Err.Description
