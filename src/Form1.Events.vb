@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 Imports VB = Microsoft.VisualBasic
-Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Imports System.IO
 
 Partial Friend Class Form1
@@ -190,10 +189,9 @@ Partial Friend Class Form1
         ' Set True here so that closing this form ends the application; see Form1_FormClosed.
         endflag = True
 
-        ' Centres the form on the primary screen; the twips round trip cancels out, e.g. screen
-        ' 1920 wide and form 800 wide gives X = 560. Width and height of 0 are ignored because
-        ' only X and Y are specified.
-        SetBounds(CInt(VB6.TwipsToPixelsX((VB6.PixelsToTwipsX(Screen.PrimaryScreen.Bounds.Width) - VB6.PixelsToTwipsX(Me.Width)) / 2)), CInt(VB6.TwipsToPixelsY((VB6.PixelsToTwipsY(Screen.PrimaryScreen.Bounds.Height) - VB6.PixelsToTwipsY(Me.Height)) / 2)), 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
+        ' Centres the form on the primary screen, e.g. screen 1920 wide and form 800 wide gives
+        ' X = 560. Width and height of 0 are ignored because only X and Y are specified.
+        SetBounds(CInt((Screen.PrimaryScreen.Bounds.Width - Me.Width) / 2), CInt((Screen.PrimaryScreen.Bounds.Height - Me.Height) / 2), 0, 0, BoundsSpecified.X Or BoundsSpecified.Y)
         On Error Resume Next
         Err.Clear()
 
@@ -208,14 +206,7 @@ Partial Friend Class Form1
         Dim Xmax As Double
         Dim errmess As String
 
-        Dim colorx As Integer
-        Dim colory As Integer
-
-        colorx = &H8000000F
-        colory = &H8000000F
-
-        ' Both arguments get the same value.
-        Call color_change(colorx, colory)
+        Call color_change(&H8000000F, &H8000000F)
 
         Comment = ""
         ' Startup always loads REF-0.MRF from the Education folder under Documents.
@@ -260,11 +251,11 @@ Partial Friend Class Form1
     ''' e.g. 0.5 becomes -0.5 and Text30 shows "(自動) ".
     ''' </summary>
     Private Sub Label12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label12.Click
-        Dim retyoko As Double
-        retyoko = CDbl(Val(Text10.text))
-        retyoko = retyoko * -1
-        Text10.text = Str(retyoko)
-        If retyoko < 0 Then
+        Dim Xmax As Double
+        Xmax = Val(Text10.text)
+        Xmax = Xmax * -1
+        Text10.text = Str(Xmax)
+        If Xmax < 0 Then
 
             Text30.Text = "(自動) "
 
@@ -272,7 +263,7 @@ Partial Friend Class Form1
 
             ' Shown in mm, as Command25 shows it; assigning Text30 raises Text30_TextChanged, which
             ' writes Text30 / 1000 back into Text10 when positive. Zero stays zero and shows " 0".
-            Text30.Text = Str(Math.Abs(retyoko) * 1000)
+            Text30.Text = Str(Math.Abs(Xmax) * 1000)
 
         End If
 
@@ -282,17 +273,17 @@ Partial Friend Class Form1
     ''' unscaled.
     ''' </summary>
     Private Sub Label13_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label13.Click
-        Dim retyoko As Double
-        retyoko = CDbl(Val(Text11.text))
-        retyoko = retyoko * -1
-        Text11.text = Str(retyoko)
-        If retyoko < 0 Then
+        Dim FX0 As Double
+        FX0 = Val(Text11.text)
+        FX0 = FX0 * -1
+        Text11.text = Str(FX0)
+        If FX0 < 0 Then
 
             Text31.Text = "(自動) "
 
         Else
 
-            Text31.Text = Str(Math.Abs(retyoko))
+            Text31.Text = Str(Math.Abs(FX0))
 
         End If
 
@@ -304,12 +295,12 @@ Partial Friend Class Form1
     ''' 32767 raises an overflow, with no handler here.
     ''' </summary>
     Private Sub Label19_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label19.Click
-        Dim retyoko As Short
-        retyoko = CDbl(Val(Text15.text))
-        retyoko = retyoko * -1
+        Dim L2 As Short
+        L2 = Val(Text15.text)
+        L2 = L2 * -1
 
-        Text15.Text = Str(retyoko)
-        If retyoko > 0 Then
+        Text15.Text = Str(L2)
+        If L2 > 0 Then
 
             Label35.text = "点で表示"
 
@@ -342,9 +333,6 @@ Partial Friend Class Form1
         Dim fnam As String
         Dim fn1 As String
 
-        Dim kekka As DialogResult
-
-
         Comment = ""
 
         OpenFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "Education"
@@ -353,7 +341,7 @@ Partial Friend Class Form1
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.Filter = "MRef File(*.MRF)|*.MRF"
 
-        kekka = OpenFileDialog1.ShowDialog()
+        OpenFileDialog1.ShowDialog()
 
         fnam = OpenFileDialog1.FileName
 
@@ -380,20 +368,10 @@ Partial Friend Class Form1
     End Sub
     Public Sub MRefWay_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MRefWay.Click
 
-        Dim sankatext1 As String
-        Dim nulls As String
-        Dim ret As Integer
-
-        Dim jekani As New System.IntPtr
-
-        jekani = Me.Handle
         ' ShellExecute is declared here to take the window handle as an Integer, so the IntPtr is
-        ' narrowed with ToInt32.
-        Dim cont As Integer = jekani.ToInt32()
-
-        ' The help page path is built from the current directory at click time, which may differ
-        ' from the program folder. The last argument, 1, is the show-window command.
-        ret = ShellExecute(cont, vbNullString, CurDir() + "\MRefhlp\gamen2.htm", vbNullString, "\", 1)
+        ' narrowed with ToInt32. The help page path is built from the current directory at click
+        ' time, which may differ from the program folder.
+        ShellExecute(Me.Handle.ToInt32(), vbNullString, CurDir() + "\MRefhlp\gamen2.htm", vbNullString, "\", SW_SHOWNORMAL)
 
     End Sub
 
@@ -402,9 +380,7 @@ Partial Friend Class Form1
         ' number 1 and reports the error.
         On Error GoTo write_error2
         Dim fn1 As String
-        Dim kaku As String
-        Dim kekka As DialogResult
-        kaku = ""
+        Dim fnam As String
         SaveFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "Education"
         SaveFileDialog1.Filter = "MRef File(*.MRF)|*.MRF"
         ' No prompt is shown when the chosen file does not yet exist.
@@ -412,17 +388,17 @@ Partial Friend Class Form1
         ' Cleared before showing, as in MRefRead_Click, so that a cancel does not keep the name
         ' chosen last time.
         SaveFileDialog1.FileName = ""
-        kekka = SaveFileDialog1.ShowDialog()
+        SaveFileDialog1.ShowDialog()
 
-        kaku = SaveFileDialog1.FileName
+        fnam = SaveFileDialog1.FileName
 
         ' Cancel returns an empty name; nothing is written.
-        If kaku = "" Then
+        If fnam = "" Then
             Exit Sub
         End If
 
-        Call put_data(kaku)
-        fn1 = System.IO.Path.GetFileName(kaku)
+        Call put_data(fnam)
+        fn1 = System.IO.Path.GetFileName(fnam)
         ' Shows the saved name without its four-character extension, as after a load.
         Label100.Text = VB.Left(fn1, Len(fn1) - 4)
 
@@ -438,12 +414,12 @@ write_error2:
     ''' Same toggle as Label19_Click, so clicking either label flips Text15.
     ''' </summary>
     Private Sub Label35_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label35.Click
-        Dim retyoko As Short
-        retyoko = CDbl(Val(Text15.text))
-        retyoko = retyoko * -1
+        Dim L2 As Short
+        L2 = Val(Text15.text)
+        L2 = L2 * -1
 
-        Text15.Text = Str(retyoko)
-        If retyoko > 0 Then
+        Text15.Text = Str(L2)
+        If L2 > 0 Then
 
             Label35.text = "点で表示"
 

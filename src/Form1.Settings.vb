@@ -249,7 +249,7 @@ Partial Friend Class Form1
         Dim Path, pat2 As String
         On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-1.MRF"
-        put_data((Path))
+        put_data(Path)
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
         Exit Sub
@@ -262,7 +262,7 @@ write_error:
         Dim Path, pat2 As String
         On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-2.MRF"
-        put_data((Path))
+        put_data(Path)
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
         Exit Sub
@@ -274,7 +274,7 @@ write_error:
         Dim Path, pat2 As String
         On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-3.MRF"
-        put_data((Path))
+        put_data(Path)
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
         Exit Sub
@@ -286,7 +286,7 @@ write_error:
         Dim Path, pat2 As String
         On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-4.MRF"
-        put_data((Path))
+        put_data(Path)
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
         Exit Sub
@@ -298,7 +298,7 @@ write_error:
         Dim Path, pat2 As String
         On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-5.MRF"
-        put_data((Path))
+        put_data(Path)
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
         Exit Sub
@@ -310,7 +310,7 @@ write_error:
         Dim Path, pat2 As String
         On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-6.MRF"
-        put_data((Path))
+        put_data(Path)
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
         Exit Sub
@@ -322,7 +322,7 @@ write_error:
         Dim Path, pat2 As String
         On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-7.MRF"
-        put_data((Path))
+        put_data(Path)
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
         Exit Sub
@@ -334,7 +334,7 @@ write_error:
         Dim Path, pat2 As String
         On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-8.MRF"
-        put_data((Path))
+        put_data(Path)
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
         Exit Sub
@@ -346,7 +346,7 @@ write_error:
         Dim Path, pat2 As String
         On Error GoTo write_error
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-9.MRF"
-        put_data((Path))
+        put_data(Path)
         pat2 = System.IO.Path.GetFileName(Path)
         Label100.Text = VB.Left(pat2, Len(pat2) - 4)
         Exit Sub
@@ -389,37 +389,37 @@ write_error:
     ''' e.g. -0.003 becomes 0.003 and shows as 3.
     ''' </summary>
     Private Sub Command25_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command25.Click
-        Dim i As Double
-        i = Val(Text10.Text)
-        i = i * (-1)
-        Text10.Text = Str(i)
-        If i < 0 Then
+        Dim Xmax As Double
+        Xmax = Val(Text10.Text)
+        Xmax = Xmax * (-1)
+        Text10.Text = Str(Xmax)
+        If Xmax < 0 Then
             Text30.Text = "(自動) "
         Else
-            Text30.Text = Str(System.Math.Abs(i) * 1000)
+            Text30.Text = Str(System.Math.Abs(Xmax) * 1000)
         End If
     End Sub
     Private Sub Command26_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command26.Click
         '最大横軸の比（複数行列の場合）を反転	
-        Dim i As Double
-        i = Val(Text11.Text)
-        i = i * (-1)
-        Text11.Text = Str(i)
-        If i < 0 Then
+        Dim FX0 As Double
+        FX0 = Val(Text11.Text)
+        FX0 = FX0 * (-1)
+        Text11.Text = Str(FX0)
+        If FX0 < 0 Then
             Text31.Text = "(自動) "
         Else
-            Text31.Text = Str(System.Math.Abs(i))
+            Text31.Text = Str(System.Math.Abs(FX0))
         End If
     End Sub
     Private Sub Command29_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command29.Click
         '表示間隔と表示の仕方
-        Dim i As Short
+        Dim L2 As Short
         ' Val returns Double. Assigning it to Short rounds the value and overflows beyond the
         ' Short range.
-        i = Val(Text15.Text)
-        i = i * (-1)
-        Text15.Text = Str(i)
-        If i > 0 Then
+        L2 = Val(Text15.Text)
+        L2 = L2 * (-1)
+        Text15.Text = Str(L2)
+        If L2 > 0 Then
             Label35.Text = "点で表示"
         Else
             Label35.Text = "線で結ぶ"
@@ -500,7 +500,7 @@ write_error:
         End If
         ' Current settings are saved to REF-0.MRF before Form2 is shown.
         Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\REF-0.MRF"
-        put_data((Path))
+        put_data(Path)
         endflag = False
         Me.Hide()
         Form2.Visible = True
