@@ -4,7 +4,7 @@ Partial Class Form1
 	''' WithEvents ties every Handles clause that names one of these fields to the field itself.
 	''' Assigning a new TextBox moves those handlers from the old control to the new one, and
 	''' assigning Nothing leaves no handler attached. Renaming a field breaks each Handles clause
-	''' that names it. This set covers suffixes 0 to 2, three boxes.
+	''' that names it.
 	''' </summary>
 	Public WithEvents _Text44_2 As System.Windows.Forms.TextBox
 	Public WithEvents _Text44_1 As System.Windows.Forms.TextBox
@@ -17,10 +17,6 @@ Partial Class Form1
 	Public WithEvents Text10 As System.Windows.Forms.TextBox
 	Public WithEvents Text16 As System.Windows.Forms.TextBox
 	Public WithEvents Text7 As System.Windows.Forms.TextBox
-	''' <summary>
-	''' This set declares suffixes 39 down to 1, which is 39 boxes, with no suffix 0. Code that
-	''' walks this set and the next one with the same index range must not expect a _Text43_0 field.
-	''' </summary>
 	Public WithEvents _Text43_39 As System.Windows.Forms.TextBox
 	Public WithEvents _Text43_38 As System.Windows.Forms.TextBox
 	Public WithEvents _Text43_37 As System.Windows.Forms.TextBox
@@ -60,10 +56,6 @@ Partial Class Form1
 	Public WithEvents _Text43_3 As System.Windows.Forms.TextBox
 	Public WithEvents _Text43_2 As System.Windows.Forms.TextBox
 	Public WithEvents _Text43_1 As System.Windows.Forms.TextBox
-	''' <summary>
-	''' This set declares suffixes 0 through 39, which is 40 boxes. It is one more than the set
-	''' above, so an index range written for one set does not fit the other unchanged.
-	''' </summary>
 	Public WithEvents _Text42_39 As System.Windows.Forms.TextBox
 	Public WithEvents _Text42_38 As System.Windows.Forms.TextBox
 	Public WithEvents _Text42_37 As System.Windows.Forms.TextBox

@@ -454,9 +454,8 @@ write_error2:
 
     Private Sub Text30_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text30.TextChanged
         If Val(Text30.Text) > 0 Then
-            ' Text30 holds a value 1000 times that of Text10: typing 500 stores " .0005"? No: 500
-            ' / 1000 stores " .5" in Text10. Non-positive text such as "(自動) " has Val 0 and
-            ' leaves Text10 with its negative flag.
+            ' Text30 holds the depth in mm, 1000 times Text10: typing 500 stores " .5" in Text10.
+            ' Non-positive text such as "(自動) " has Val 0 and leaves Text10 with its negative flag.
             Text10.Text = Str(Val(Text30.Text) / 1000)
         End If
 

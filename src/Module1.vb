@@ -150,7 +150,7 @@ Module Module1
 
         '第４行
         For jjj = 1 To 40
-            ' These records are read only to advance the file, and their fields are discarded.
+            ' Reads the next record into H; the loop after this one takes its fields.
             Input(1, H(jjj))
         Next jjj
 
